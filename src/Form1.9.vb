@@ -16,20 +16,19 @@ Partial Friend Class Form1
         End If
         'Bit size calculation 1 bit
         TextBox4.Text = TextBox1.Text
-        ' Both operands are strings, so VB converts each to Double before multiplying and writes
-        ' the product back as text. Example: a reference value of 0.05 at 14000 RPM gives 700. A
-        ' reference box holding blank or non-numeric text throws here, and none of the rows after
-        ' it are filled.
-        TextBox17.Text = TextBox13.Text * TextBox1.Text
+        ' Val reads the reference value with its "." decimal point whatever the regional settings,
+        ' VB converts the RPM text to Double before multiplying, and the product is written back
+        ' as text. Example: a reference value of 0.05 at 14000 RPM gives 700.
+        TextBox17.Text = Val(TextBox13.Text) * TextBox1.Text
         ' Reference boxes are not numbered in step with the result boxes. Each result is tied to
         ' its source only by its own line, so keep these pairings when rearranging the table.
-        TextBox18.Text = TextBox58.Text * TextBox1.Text
-        TextBox22.Text = TextBox16.Text * TextBox1.Text
-        TextBox21.Text = TextBox15.Text * TextBox1.Text
-        TextBox25.Text = TextBox62.Text * TextBox1.Text
-        TextBox24.Text = TextBox61.Text * TextBox1.Text
-        TextBox28.Text = TextBox65.Text * TextBox1.Text
-        TextBox27.Text = TextBox64.Text * TextBox1.Text
+        TextBox18.Text = Val(TextBox58.Text) * TextBox1.Text
+        TextBox22.Text = Val(TextBox16.Text) * TextBox1.Text
+        TextBox21.Text = Val(TextBox15.Text) * TextBox1.Text
+        TextBox25.Text = Val(TextBox62.Text) * TextBox1.Text
+        TextBox24.Text = Val(TextBox61.Text) * TextBox1.Text
+        TextBox28.Text = Val(TextBox65.Text) * TextBox1.Text
+        TextBox27.Text = Val(TextBox64.Text) * TextBox1.Text
         'Bit size calculation 2 bits
         TextBox53.Text = TextBox1.Text
         ' The two-flute rows read back the one-flute results written above instead of multiplying
@@ -62,14 +61,14 @@ Partial Friend Class Form1
         ' Every table below repeats this pattern. Eight reference values are multiplied by RPM,
         ' then the two- and three-flute rows are derived from those products. A change to the rule
         ' has to be made in each block separately.
-        TextBox121.Text = TextBox179.Text * TextBox1.Text
-        TextBox125.Text = TextBox175.Text * TextBox1.Text
-        TextBox133.Text = TextBox155.Text * TextBox1.Text
-        TextBox137.Text = TextBox151.Text * TextBox1.Text
-        TextBox132.Text = TextBox145.Text * TextBox1.Text
-        TextBox128.Text = TextBox127.Text * TextBox1.Text
-        TextBox120.Text = TextBox119.Text * TextBox1.Text
-        TextBox116.Text = TextBox117.Text * TextBox1.Text
+        TextBox121.Text = Val(TextBox179.Text) * TextBox1.Text
+        TextBox125.Text = Val(TextBox175.Text) * TextBox1.Text
+        TextBox133.Text = Val(TextBox155.Text) * TextBox1.Text
+        TextBox137.Text = Val(TextBox151.Text) * TextBox1.Text
+        TextBox132.Text = Val(TextBox145.Text) * TextBox1.Text
+        TextBox128.Text = Val(TextBox127.Text) * TextBox1.Text
+        TextBox120.Text = Val(TextBox119.Text) * TextBox1.Text
+        TextBox116.Text = Val(TextBox117.Text) * TextBox1.Text
         'Interrupt rate calculation 2 bits
         TextBox146.Text = TextBox118.Text
         ' This reads TextBox121 and the other one-flute results from the block above, not
@@ -97,14 +96,14 @@ Partial Friend Class Form1
         TextBox172.Text = TextBox116.Text * 3
         'Rate profile calculation bit size 1
         TextBox202.Text = TextBox1.Text
-        TextBox205.Text = TextBox431.Text * TextBox1.Text
-        TextBox209.Text = TextBox427.Text * TextBox1.Text
-        TextBox217.Text = TextBox407.Text * TextBox1.Text
-        TextBox221.Text = TextBox403.Text * TextBox1.Text
-        TextBox216.Text = TextBox397.Text * TextBox1.Text
-        TextBox212.Text = TextBox379.Text * TextBox1.Text
-        TextBox204.Text = TextBox371.Text * TextBox1.Text
-        TextBox200.Text = TextBox369.Text * TextBox1.Text
+        TextBox205.Text = Val(TextBox431.Text) * TextBox1.Text
+        TextBox209.Text = Val(TextBox427.Text) * TextBox1.Text
+        TextBox217.Text = Val(TextBox407.Text) * TextBox1.Text
+        TextBox221.Text = Val(TextBox403.Text) * TextBox1.Text
+        TextBox216.Text = Val(TextBox397.Text) * TextBox1.Text
+        TextBox212.Text = Val(TextBox379.Text) * TextBox1.Text
+        TextBox204.Text = Val(TextBox371.Text) * TextBox1.Text
+        TextBox200.Text = Val(TextBox369.Text) * TextBox1.Text
         'Rate profile 2 bit size
         TextBox230.Text = TextBox1.Text
         TextBox233.Text = TextBox205.Text * 2
@@ -129,14 +128,14 @@ Partial Friend Class Form1
         TextBox286.Text = TextBox1.Text
         ' This heading text is reused for the blocks starting at 197 and 287. The source boxes,
         ' not the heading, identify which table a block fills.
-        TextBox289.Text = TextBox683.Text * TextBox1.Text
-        TextBox293.Text = TextBox679.Text * TextBox1.Text
-        TextBox301.Text = TextBox659.Text * TextBox1.Text
-        TextBox305.Text = TextBox655.Text * TextBox1.Text
-        TextBox300.Text = TextBox649.Text * TextBox1.Text
-        TextBox296.Text = TextBox631.Text * TextBox1.Text
-        TextBox288.Text = TextBox623.Text * TextBox1.Text
-        TextBox284.Text = TextBox621.Text * TextBox1.Text
+        TextBox289.Text = Val(TextBox683.Text) * TextBox1.Text
+        TextBox293.Text = Val(TextBox679.Text) * TextBox1.Text
+        TextBox301.Text = Val(TextBox659.Text) * TextBox1.Text
+        TextBox305.Text = Val(TextBox655.Text) * TextBox1.Text
+        TextBox300.Text = Val(TextBox649.Text) * TextBox1.Text
+        TextBox296.Text = Val(TextBox631.Text) * TextBox1.Text
+        TextBox288.Text = Val(TextBox623.Text) * TextBox1.Text
+        TextBox284.Text = Val(TextBox621.Text) * TextBox1.Text
         'Rate profile table interrupt frequency 2 bits
         TextBox314.Text = TextBox1.Text
         TextBox317.Text = TextBox289.Text * 2
@@ -160,14 +159,14 @@ Partial Friend Class Form1
         'Rate profile table requested Hz rate
         TextBox370.Text = TextBox1.Text
         ' The same heading appears again at 227 with different source boxes.
-        TextBox373.Text = TextBox878.Text * TextBox1.Text
-        TextBox377.Text = TextBox877.Text * TextBox1.Text
-        TextBox385.Text = TextBox875.Text * TextBox1.Text
-        TextBox389.Text = TextBox874.Text * TextBox1.Text
-        TextBox384.Text = TextBox872.Text * TextBox1.Text
-        TextBox380.Text = TextBox871.Text * TextBox1.Text
-        TextBox372.Text = TextBox869.Text * TextBox1.Text
-        TextBox368.Text = TextBox868.Text * TextBox1.Text
+        TextBox373.Text = Val(TextBox878.Text) * TextBox1.Text
+        TextBox377.Text = Val(TextBox877.Text) * TextBox1.Text
+        TextBox385.Text = Val(TextBox875.Text) * TextBox1.Text
+        TextBox389.Text = Val(TextBox874.Text) * TextBox1.Text
+        TextBox384.Text = Val(TextBox872.Text) * TextBox1.Text
+        TextBox380.Text = Val(TextBox871.Text) * TextBox1.Text
+        TextBox372.Text = Val(TextBox869.Text) * TextBox1.Text
+        TextBox368.Text = Val(TextBox868.Text) * TextBox1.Text
         'Rate profile table requested Hz rate 2 bits
         TextBox398.Text = TextBox1.Text
         TextBox401.Text = TextBox373.Text * 2
@@ -193,14 +192,14 @@ Partial Friend Class Form1
         ' The same heading appears again at 257. Its source boxes run 914, 913, 911, 910, 908,
         ' 907, 905, 904, skipping every third number, and that pattern is kept in each of these
         ' later tables.
-        TextBox457.Text = TextBox914.Text * TextBox1.Text
-        TextBox461.Text = TextBox913.Text * TextBox1.Text
-        TextBox469.Text = TextBox911.Text * TextBox1.Text
-        TextBox473.Text = TextBox910.Text * TextBox1.Text
-        TextBox468.Text = TextBox908.Text * TextBox1.Text
-        TextBox464.Text = TextBox907.Text * TextBox1.Text
-        TextBox456.Text = TextBox905.Text * TextBox1.Text
-        TextBox452.Text = TextBox904.Text * TextBox1.Text
+        TextBox457.Text = Val(TextBox914.Text) * TextBox1.Text
+        TextBox461.Text = Val(TextBox913.Text) * TextBox1.Text
+        TextBox469.Text = Val(TextBox911.Text) * TextBox1.Text
+        TextBox473.Text = Val(TextBox910.Text) * TextBox1.Text
+        TextBox468.Text = Val(TextBox908.Text) * TextBox1.Text
+        TextBox464.Text = Val(TextBox907.Text) * TextBox1.Text
+        TextBox456.Text = Val(TextBox905.Text) * TextBox1.Text
+        TextBox452.Text = Val(TextBox904.Text) * TextBox1.Text
         'Rate table actual delta rate profile 2 bits
         TextBox482.Text = TextBox1.Text
         TextBox485.Text = TextBox457.Text * 2
@@ -226,14 +225,14 @@ Partial Friend Class Form1
         ' Sources here run from TextBox950 downward. The output boxes are distinct from the
         ' earlier tables, so blocks can be reordered only together with their two- and three-flute
         ' followers.
-        TextBox541.Text = TextBox950.Text * TextBox1.Text
-        TextBox545.Text = TextBox949.Text * TextBox1.Text
-        TextBox553.Text = TextBox947.Text * TextBox1.Text
-        TextBox557.Text = TextBox946.Text * TextBox1.Text
-        TextBox552.Text = TextBox944.Text * TextBox1.Text
-        TextBox548.Text = TextBox943.Text * TextBox1.Text
-        TextBox540.Text = TextBox941.Text * TextBox1.Text
-        TextBox536.Text = TextBox940.Text * TextBox1.Text
+        TextBox541.Text = Val(TextBox950.Text) * TextBox1.Text
+        TextBox545.Text = Val(TextBox949.Text) * TextBox1.Text
+        TextBox553.Text = Val(TextBox947.Text) * TextBox1.Text
+        TextBox557.Text = Val(TextBox946.Text) * TextBox1.Text
+        TextBox552.Text = Val(TextBox944.Text) * TextBox1.Text
+        TextBox548.Text = Val(TextBox943.Text) * TextBox1.Text
+        TextBox540.Text = Val(TextBox941.Text) * TextBox1.Text
+        TextBox536.Text = Val(TextBox940.Text) * TextBox1.Text
         'Rate profile table interrupt frequency 2 bits
         TextBox566.Text = TextBox1.Text
         TextBox569.Text = TextBox541.Text * 2
@@ -256,14 +255,14 @@ Partial Friend Class Form1
         TextBox592.Text = TextBox536.Text * 3
         'Rate profile table requested Hz rate
         TextBox622.Text = TextBox1.Text
-        TextBox625.Text = TextBox986.Text * TextBox1.Text
-        TextBox629.Text = TextBox985.Text * TextBox1.Text
-        TextBox637.Text = TextBox983.Text * TextBox1.Text
-        TextBox641.Text = TextBox982.Text * TextBox1.Text
-        TextBox636.Text = TextBox980.Text * TextBox1.Text
-        TextBox632.Text = TextBox979.Text * TextBox1.Text
-        TextBox624.Text = TextBox977.Text * TextBox1.Text
-        TextBox620.Text = TextBox976.Text * TextBox1.Text
+        TextBox625.Text = Val(TextBox986.Text) * TextBox1.Text
+        TextBox629.Text = Val(TextBox985.Text) * TextBox1.Text
+        TextBox637.Text = Val(TextBox983.Text) * TextBox1.Text
+        TextBox641.Text = Val(TextBox982.Text) * TextBox1.Text
+        TextBox636.Text = Val(TextBox980.Text) * TextBox1.Text
+        TextBox632.Text = Val(TextBox979.Text) * TextBox1.Text
+        TextBox624.Text = Val(TextBox977.Text) * TextBox1.Text
+        TextBox620.Text = Val(TextBox976.Text) * TextBox1.Text
         'Rate profile table requested Hz rate 2 bits
         TextBox650.Text = TextBox1.Text
         TextBox653.Text = TextBox625.Text * 2
@@ -286,14 +285,14 @@ Partial Friend Class Form1
         TextBox676.Text = TextBox620.Text * 3
         'Rate table actual delta rate profile
         TextBox706.Text = TextBox1.Text
-        TextBox709.Text = TextBox1022.Text * TextBox1.Text
-        TextBox713.Text = TextBox1021.Text * TextBox1.Text
-        TextBox721.Text = TextBox1019.Text * TextBox1.Text
-        TextBox725.Text = TextBox1018.Text * TextBox1.Text
-        TextBox720.Text = TextBox1016.Text * TextBox1.Text
-        TextBox716.Text = TextBox1015.Text * TextBox1.Text
-        TextBox708.Text = TextBox1013.Text * TextBox1.Text
-        TextBox704.Text = TextBox1012.Text * TextBox1.Text
+        TextBox709.Text = Val(TextBox1022.Text) * TextBox1.Text
+        TextBox713.Text = Val(TextBox1021.Text) * TextBox1.Text
+        TextBox721.Text = Val(TextBox1019.Text) * TextBox1.Text
+        TextBox725.Text = Val(TextBox1018.Text) * TextBox1.Text
+        TextBox720.Text = Val(TextBox1016.Text) * TextBox1.Text
+        TextBox716.Text = Val(TextBox1015.Text) * TextBox1.Text
+        TextBox708.Text = Val(TextBox1013.Text) * TextBox1.Text
+        TextBox704.Text = Val(TextBox1012.Text) * TextBox1.Text
         'Rate table actual delta rate profile 2 bits
         TextBox734.Text = TextBox1.Text
         TextBox737.Text = TextBox709.Text * 2
@@ -318,14 +317,14 @@ Partial Friend Class Form1
         TextBox790.Text = TextBox1.Text
         ' This is the last table. Its two- and three-flute rows below depend on these eight
         ' products in the same way as the earlier blocks.
-        TextBox793.Text = TextBox1058.Text * TextBox1.Text
-        TextBox797.Text = TextBox1057.Text * TextBox1.Text
-        TextBox805.Text = TextBox1055.Text * TextBox1.Text
-        TextBox809.Text = TextBox1054.Text * TextBox1.Text
-        TextBox804.Text = TextBox1052.Text * TextBox1.Text
-        TextBox800.Text = TextBox1051.Text * TextBox1.Text
-        TextBox792.Text = TextBox1049.Text * TextBox1.Text
-        TextBox788.Text = TextBox1048.Text * TextBox1.Text
+        TextBox793.Text = Val(TextBox1058.Text) * TextBox1.Text
+        TextBox797.Text = Val(TextBox1057.Text) * TextBox1.Text
+        TextBox805.Text = Val(TextBox1055.Text) * TextBox1.Text
+        TextBox809.Text = Val(TextBox1054.Text) * TextBox1.Text
+        TextBox804.Text = Val(TextBox1052.Text) * TextBox1.Text
+        TextBox800.Text = Val(TextBox1051.Text) * TextBox1.Text
+        TextBox792.Text = Val(TextBox1049.Text) * TextBox1.Text
+        TextBox788.Text = Val(TextBox1048.Text) * TextBox1.Text
         'Rate profile table interrupt frequency 2 bits
         TextBox818.Text = TextBox1.Text
         TextBox821.Text = TextBox793.Text * 2

@@ -44,25 +44,35 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub CalculateShowsRpmAndChipLoadTimesRpmTimesFlutesInEveryTable()
-        Using form = StartForm()
-            form.TextBox1.Text = "14000"
-            form.Button1.PerformClick()
-            For Each table In form.Controls.OfType(Of GroupBox)()
-                Dim rpmBoxes = table.Controls.OfType(Of TextBox)().Where(Function(t) t.BackColor = Color.LawnGreen)
-                Assert.Equal({"RPM = ", "14000"}, rpmBoxes.Select(Function(t) t.Text).OrderBy(Function(s) s.Length).Reverse())
-            Next
-            ' HARDWOOD 1/8": 0.003; ACRYLIC 1/8" low 0.003 and 1/4" high 0.010; PHENOLIC 1/8": 0.004.
-            Dim expected = New Dictionary(Of TextBox, Double) From {
-                {form.TextBox17, 42}, {form.TextBox40, 84}, {form.TextBox108, 126},
-                {form.TextBox541, 42}, {form.TextBox569, 84}, {form.TextBox597, 126},
-                {form.TextBox557, 140}, {form.TextBox585, 280}, {form.TextBox613, 420},
-                {form.TextBox793, 56}, {form.TextBox821, 112}, {form.TextBox849, 168}}
-            For Each cell In expected
-                Assert.Equal(cell.Value, CDbl(cell.Key.Text), 6)
-            Next
-        End Using
+    <Theory>
+    <InlineData("en-US")>
+    <InlineData("fr-FR")>
+    Public Sub CalculateShowsRpmAndChipLoadTimesRpmTimesFlutesInEveryTable(culture As String)
+        ' The chip loads are written "0.003" whatever the user's regional settings, where a decimal
+        ' comma may be the rule.
+        Dim before = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo(culture)
+        Try
+            Using form = StartForm()
+                form.TextBox1.Text = "14000"
+                form.Button1.PerformClick()
+                For Each table In form.Controls.OfType(Of GroupBox)()
+                    Dim rpmBoxes = table.Controls.OfType(Of TextBox)().Where(Function(t) t.BackColor = Color.LawnGreen)
+                    Assert.Equal({"RPM = ", "14000"}, rpmBoxes.Select(Function(t) t.Text).OrderBy(Function(s) s.Length).Reverse())
+                Next
+                ' HARDWOOD 1/8": 0.003; ACRYLIC 1/8" low 0.003 and 1/4" high 0.010; PHENOLIC 1/8": 0.004.
+                Dim expected = New Dictionary(Of TextBox, Double) From {
+                    {form.TextBox17, 42}, {form.TextBox40, 84}, {form.TextBox108, 126},
+                    {form.TextBox541, 42}, {form.TextBox569, 84}, {form.TextBox597, 126},
+                    {form.TextBox557, 140}, {form.TextBox585, 280}, {form.TextBox613, 420},
+                    {form.TextBox793, 56}, {form.TextBox821, 112}, {form.TextBox849, 168}}
+                For Each cell In expected
+                    Assert.Equal(cell.Value, CDbl(cell.Key.Text), 6)
+                Next
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = before
+        End Try
     End Sub
 
     <Fact>

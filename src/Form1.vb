@@ -1,957 +1,350 @@
-Partial Class Form1
+Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.  
-    'Do not modify it using the code editor.
-    <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
-        Me.TextBox834 = New System.Windows.Forms.TextBox()
-        Me.TextBox835 = New System.Windows.Forms.TextBox()
-        Me.TextBox836 = New System.Windows.Forms.TextBox()
-        Me.TextBox837 = New System.Windows.Forms.TextBox()
-        Me.TextBox838 = New System.Windows.Forms.TextBox()
-        Me.GroupBox31 = New System.Windows.Forms.GroupBox()
-        Me.TextBox857 = New System.Windows.Forms.TextBox()
-        Me.TextBox1071 = New System.Windows.Forms.TextBox()
-        Me.TextBox1072 = New System.Windows.Forms.TextBox()
-        Me.TextBox1073 = New System.Windows.Forms.TextBox()
-        Me.TextBox1074 = New System.Windows.Forms.TextBox()
-        Me.TextBox1075 = New System.Windows.Forms.TextBox()
-        Me.TextBox1076 = New System.Windows.Forms.TextBox()
-        Me.TextBox1077 = New System.Windows.Forms.TextBox()
-        Me.TextBox1078 = New System.Windows.Forms.TextBox()
-        Me.TextBox1079 = New System.Windows.Forms.TextBox()
-        Me.TextBox1080 = New System.Windows.Forms.TextBox()
-        Me.TextBox1081 = New System.Windows.Forms.TextBox()
-        Me.TextBox1082 = New System.Windows.Forms.TextBox()
-        Me.TextBox839 = New System.Windows.Forms.TextBox()
-        Me.TextBox840 = New System.Windows.Forms.TextBox()
-        Me.TextBox841 = New System.Windows.Forms.TextBox()
-        Me.TextBox843 = New System.Windows.Forms.TextBox()
-        Me.TextBox844 = New System.Windows.Forms.TextBox()
-        Me.TextBox846 = New System.Windows.Forms.TextBox()
-        Me.TextBox848 = New System.Windows.Forms.TextBox()
-        Me.TextBox849 = New System.Windows.Forms.TextBox()
-        Me.TextBox850 = New System.Windows.Forms.TextBox()
-        Me.TextBox852 = New System.Windows.Forms.TextBox()
-        Me.TextBox853 = New System.Windows.Forms.TextBox()
-        Me.TextBox854 = New System.Windows.Forms.TextBox()
-        Me.TextBox856 = New System.Windows.Forms.TextBox()
-        Me.TextBox858 = New System.Windows.Forms.TextBox()
-        Me.TextBox859 = New System.Windows.Forms.TextBox()
-        Me.TextBox860 = New System.Windows.Forms.TextBox()
-        Me.TextBox861 = New System.Windows.Forms.TextBox()
-        Me.TextBox862 = New System.Windows.Forms.TextBox()
-        Me.TextBox863 = New System.Windows.Forms.TextBox()
-        Me.TextBox864 = New System.Windows.Forms.TextBox()
-        Me.TextBox865 = New System.Windows.Forms.TextBox()
-        Me.TextBox866 = New System.Windows.Forms.TextBox()
-        Me.TextBox867 = New System.Windows.Forms.TextBox()
-        Me.TextBox56 = New System.Windows.Forms.TextBox()
-        Me.TextBox57 = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.Label4 = New System.Windows.Forms.Label()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.GroupBox1.SuspendLayout()
-        Me.GroupBox2.SuspendLayout()
-        Me.GroupBox4.SuspendLayout()
-        Me.GroupBox5.SuspendLayout()
-        Me.GroupBox6.SuspendLayout()
-        Me.GroupBox7.SuspendLayout()
-        Me.GroupBox8.SuspendLayout()
-        Me.GroupBox9.SuspendLayout()
-        Me.GroupBox10.SuspendLayout()
-        Me.GroupBox11.SuspendLayout()
-        Me.GroupBox12.SuspendLayout()
-        Me.GroupBox13.SuspendLayout()
-        Me.GroupBox14.SuspendLayout()
-        Me.GroupBox15.SuspendLayout()
-        Me.GroupBox16.SuspendLayout()
-        Me.GroupBox17.SuspendLayout()
-        Me.GroupBox18.SuspendLayout()
-        Me.GroupBox19.SuspendLayout()
-        Me.GroupBox20.SuspendLayout()
-        Me.GroupBox21.SuspendLayout()
-        Me.GroupBox22.SuspendLayout()
-        Me.GroupBox23.SuspendLayout()
-        Me.GroupBox24.SuspendLayout()
-        Me.GroupBox25.SuspendLayout()
-        Me.GroupBox26.SuspendLayout()
-        Me.GroupBox27.SuspendLayout()
-        Me.GroupBox28.SuspendLayout()
-        Me.GroupBox29.SuspendLayout()
-        Me.GroupBox30.SuspendLayout()
-        Me.GroupBox31.SuspendLayout()
-        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SuspendLayout()
-        '
-        'Label1
-        '
-        Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.Location = New System.Drawing.Point(130, 298)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(617, 18)
-        Me.Label1.TabIndex = 1
-        Me.Label1.Text = "RECOMMENDED RPM / FEED RATES FOR SOLID CARBIDE SPIRAL ROUTER BITS"
-        '
-        'Label2
-        '
-        Me.Label2.AutoSize = True
-        Me.Label2.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(131, 322)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(171, 18)
-        Me.Label2.TabIndex = 2
-        Me.Label2.Text = "To Find Your Feed Rate"
-        '
-        'Label3
-        '
-        Me.Label3.AutoSize = True
-        Me.Label3.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.Location = New System.Drawing.Point(131, 344)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(134, 18)
-        Me.Label3.TabIndex = 3
-        Me.Label3.Text = "Enter RPM's here:"
-        '
-        'TextBox1
-        '
-        Me.TextBox1.BackColor = System.Drawing.Color.LawnGreen
-        Me.TextBox1.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox1.Location = New System.Drawing.Point(306, 330)
-        Me.TextBox1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(78, 32)
-        Me.TextBox1.TabIndex = 4
-        Me.TextBox1.Tag = "Enter RPM"
-        Me.TextBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'GroupBox1
-        '
-        Me.GroupBox1.CausesValidation = False
-        Me.GroupBox1.Controls.Add(Me.TextBox63)
-        Me.GroupBox1.Controls.Add(Me.TextBox64)
-        Me.GroupBox1.Controls.Add(Me.TextBox65)
-        Me.GroupBox1.Controls.Add(Me.TextBox60)
-        Me.GroupBox1.Controls.Add(Me.TextBox61)
-        Me.GroupBox1.Controls.Add(Me.TextBox62)
-        Me.GroupBox1.Controls.Add(Me.TextBox14)
-        Me.GroupBox1.Controls.Add(Me.TextBox15)
-        Me.GroupBox1.Controls.Add(Me.TextBox16)
-        Me.GroupBox1.Controls.Add(Me.TextBox59)
-        Me.GroupBox1.Controls.Add(Me.TextBox58)
-        Me.GroupBox1.Controls.Add(Me.TextBox26)
-        Me.GroupBox1.Controls.Add(Me.TextBox27)
-        Me.GroupBox1.Controls.Add(Me.TextBox28)
-        Me.GroupBox1.Controls.Add(Me.TextBox23)
-        Me.GroupBox1.Controls.Add(Me.TextBox24)
-        Me.GroupBox1.Controls.Add(Me.TextBox25)
-        Me.GroupBox1.Controls.Add(Me.TextBox20)
-        Me.GroupBox1.Controls.Add(Me.TextBox21)
-        Me.GroupBox1.Controls.Add(Me.TextBox22)
-        Me.GroupBox1.Controls.Add(Me.TextBox19)
-        Me.GroupBox1.Controls.Add(Me.TextBox18)
-        Me.GroupBox1.Controls.Add(Me.TextBox17)
-        Me.GroupBox1.Controls.Add(Me.TextBox13)
-        Me.GroupBox1.Controls.Add(Me.TextBox12)
-        Me.GroupBox1.Controls.Add(Me.TextBox11)
-        Me.GroupBox1.Controls.Add(Me.TextBox10)
-        Me.GroupBox1.Controls.Add(Me.TextBox9)
-        Me.GroupBox1.Controls.Add(Me.TextBox8)
-        Me.GroupBox1.Controls.Add(Me.TextBox7)
-        Me.GroupBox1.Controls.Add(Me.TextBox6)
-        Me.GroupBox1.Controls.Add(Me.TextBox5)
-        Me.GroupBox1.Controls.Add(Me.TextBox4)
-        Me.GroupBox1.Controls.Add(Me.TextBox3)
-        Me.GroupBox1.Controls.Add(Me.TextBox2)
-        Me.GroupBox1.FlatStyle = System.Windows.Forms.FlatStyle.System
-        Me.GroupBox1.Location = New System.Drawing.Point(53, 370)
-        Me.GroupBox1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.GroupBox1.Size = New System.Drawing.Size(716, 318)
-        Me.GroupBox1.TabIndex = 5
-        Me.GroupBox1.TabStop = False
-        '
-        'TextBox63
-        '
-        Me.TextBox63.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox63.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox63.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox63.Location = New System.Drawing.Point(328, 281)
-        Me.TextBox63.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox63.Name = "TextBox63"
-        Me.TextBox63.ReadOnly = True
-        Me.TextBox63.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox63.TabIndex = 41
-        Me.TextBox63.Text = "-"
-        Me.TextBox63.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox64
-        '
-        Me.TextBox64.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox64.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox64.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox64.Location = New System.Drawing.Point(378, 281)
-        Me.TextBox64.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox64.Name = "TextBox64"
-        Me.TextBox64.ReadOnly = True
-        Me.TextBox64.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox64.TabIndex = 40
-        Me.TextBox64.Text = "0.021"
-        Me.TextBox64.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox65
-        '
-        Me.TextBox65.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox65.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox65.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox65.Location = New System.Drawing.Point(250, 281)
-        Me.TextBox65.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox65.Name = "TextBox65"
-        Me.TextBox65.ReadOnly = True
-        Me.TextBox65.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox65.TabIndex = 39
-        Me.TextBox65.Text = "0.019"
-        Me.TextBox65.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox60
-        '
-        Me.TextBox60.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox60.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox60.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox60.Location = New System.Drawing.Point(328, 259)
-        Me.TextBox60.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox60.Name = "TextBox60"
-        Me.TextBox60.ReadOnly = True
-        Me.TextBox60.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox60.TabIndex = 38
-        Me.TextBox60.Text = "-"
-        Me.TextBox60.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox61
-        '
-        Me.TextBox61.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox61.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox61.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox61.Location = New System.Drawing.Point(378, 259)
-        Me.TextBox61.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox61.Name = "TextBox61"
-        Me.TextBox61.ReadOnly = True
-        Me.TextBox61.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox61.TabIndex = 37
-        Me.TextBox61.Text = "0.018"
-        Me.TextBox61.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox62
-        '
-        Me.TextBox62.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox62.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox62.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox62.Location = New System.Drawing.Point(250, 259)
-        Me.TextBox62.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox62.Name = "TextBox62"
-        Me.TextBox62.ReadOnly = True
-        Me.TextBox62.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox62.TabIndex = 36
-        Me.TextBox62.Text = "0.015"
-        Me.TextBox62.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox14
-        '
-        Me.TextBox14.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox14.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox14.Location = New System.Drawing.Point(328, 237)
-        Me.TextBox14.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.ReadOnly = True
-        Me.TextBox14.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox14.TabIndex = 35
-        Me.TextBox14.Text = "-"
-        Me.TextBox14.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox15
-        '
-        Me.TextBox15.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox15.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox15.Location = New System.Drawing.Point(378, 237)
-        Me.TextBox15.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.ReadOnly = True
-        Me.TextBox15.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox15.TabIndex = 34
-        Me.TextBox15.Text = "0.011"
-        Me.TextBox15.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox16
-        '
-        Me.TextBox16.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox16.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox16.Location = New System.Drawing.Point(250, 237)
-        Me.TextBox16.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.ReadOnly = True
-        Me.TextBox16.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox16.TabIndex = 33
-        Me.TextBox16.Text = "0.009"
-        Me.TextBox16.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox59
-        '
-        Me.TextBox59.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox59.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox59.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox59.Location = New System.Drawing.Point(328, 215)
-        Me.TextBox59.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox59.Name = "TextBox59"
-        Me.TextBox59.ReadOnly = True
-        Me.TextBox59.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox59.TabIndex = 32
-        Me.TextBox59.Text = "-"
-        Me.TextBox59.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox58
-        '
-        Me.TextBox58.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox58.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox58.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox58.Location = New System.Drawing.Point(378, 215)
-        Me.TextBox58.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox58.Name = "TextBox58"
-        Me.TextBox58.ReadOnly = True
-        Me.TextBox58.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox58.TabIndex = 31
-        Me.TextBox58.Text = "0.005"
-        Me.TextBox58.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox26
-        '
-        Me.TextBox26.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox26.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox26.Location = New System.Drawing.Point(535, 281)
-        Me.TextBox26.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox26.Name = "TextBox26"
-        Me.TextBox26.ReadOnly = True
-        Me.TextBox26.Size = New System.Drawing.Size(52, 22)
-        Me.TextBox26.TabIndex = 30
-        Me.TextBox26.Text = "-"
-        Me.TextBox26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox27
-        '
-        Me.TextBox27.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox27.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox27.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox27.Location = New System.Drawing.Point(584, 281)
-        Me.TextBox27.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox27.Name = "TextBox27"
-        Me.TextBox27.ReadOnly = True
-        Me.TextBox27.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox27.TabIndex = 29
-        Me.TextBox27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox28
-        '
-        Me.TextBox28.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox28.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox28.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox28.Location = New System.Drawing.Point(456, 281)
-        Me.TextBox28.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.ReadOnly = True
-        Me.TextBox28.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox28.TabIndex = 28
-        Me.TextBox28.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox23
-        '
-        Me.TextBox23.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox23.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox23.Location = New System.Drawing.Point(535, 259)
-        Me.TextBox23.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.ReadOnly = True
-        Me.TextBox23.Size = New System.Drawing.Size(52, 22)
-        Me.TextBox23.TabIndex = 27
-        Me.TextBox23.Text = "-"
-        Me.TextBox23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox24
-        '
-        Me.TextBox24.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox24.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox24.Location = New System.Drawing.Point(584, 259)
-        Me.TextBox24.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.ReadOnly = True
-        Me.TextBox24.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox24.TabIndex = 26
-        Me.TextBox24.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox25
-        '
-        Me.TextBox25.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox25.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox25.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox25.Location = New System.Drawing.Point(456, 259)
-        Me.TextBox25.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox25.Name = "TextBox25"
-        Me.TextBox25.ReadOnly = True
-        Me.TextBox25.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox25.TabIndex = 25
-        Me.TextBox25.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox20
-        '
-        Me.TextBox20.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox20.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox20.Location = New System.Drawing.Point(535, 237)
-        Me.TextBox20.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.ReadOnly = True
-        Me.TextBox20.Size = New System.Drawing.Size(52, 22)
-        Me.TextBox20.TabIndex = 24
-        Me.TextBox20.Text = "-"
-        Me.TextBox20.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox21
-        '
-        Me.TextBox21.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox21.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox21.Location = New System.Drawing.Point(584, 237)
-        Me.TextBox21.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.ReadOnly = True
-        Me.TextBox21.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox21.TabIndex = 23
-        Me.TextBox21.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox22
-        '
-        Me.TextBox22.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox22.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox22.Location = New System.Drawing.Point(456, 237)
-        Me.TextBox22.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.ReadOnly = True
-        Me.TextBox22.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox22.TabIndex = 22
-        Me.TextBox22.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox19
-        '
-        Me.TextBox19.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox19.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox19.Location = New System.Drawing.Point(535, 215)
-        Me.TextBox19.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.ReadOnly = True
-        Me.TextBox19.Size = New System.Drawing.Size(52, 22)
-        Me.TextBox19.TabIndex = 21
-        Me.TextBox19.Text = "-"
-        Me.TextBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox18
-        '
-        Me.TextBox18.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox18.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox18.Location = New System.Drawing.Point(584, 215)
-        Me.TextBox18.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.ReadOnly = True
-        Me.TextBox18.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox18.TabIndex = 20
-        Me.TextBox18.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox17
-        '
-        Me.TextBox17.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox17.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox17.Location = New System.Drawing.Point(456, 215)
-        Me.TextBox17.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.ReadOnly = True
-        Me.TextBox17.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox17.TabIndex = 19
-        Me.TextBox17.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox13
-        '
-        Me.TextBox13.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox13.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox13.Location = New System.Drawing.Point(250, 215)
-        Me.TextBox13.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.ReadOnly = True
-        Me.TextBox13.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox13.TabIndex = 15
-        Me.TextBox13.Text = "0.003"
-        Me.TextBox13.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox12
-        '
-        Me.TextBox12.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox12.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox12.Location = New System.Drawing.Point(52, 281)
-        Me.TextBox12.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.ReadOnly = True
-        Me.TextBox12.Size = New System.Drawing.Size(200, 22)
-        Me.TextBox12.TabIndex = 14
-        Me.TextBox12.Text = "1/2"" and larger"
-        '
-        'TextBox11
-        '
-        Me.TextBox11.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox11.Location = New System.Drawing.Point(52, 259)
-        Me.TextBox11.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.ReadOnly = True
-        Me.TextBox11.Size = New System.Drawing.Size(200, 22)
-        Me.TextBox11.TabIndex = 13
-        Me.TextBox11.Text = "3/8"""
-        '
-        'TextBox10
-        '
-        Me.TextBox10.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox10.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox10.Location = New System.Drawing.Point(52, 237)
-        Me.TextBox10.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.ReadOnly = True
-        Me.TextBox10.Size = New System.Drawing.Size(200, 22)
-        Me.TextBox10.TabIndex = 12
-        Me.TextBox10.Text = "1/4"""
-        '
-        'TextBox9
-        '
-        Me.TextBox9.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox9.Location = New System.Drawing.Point(52, 215)
-        Me.TextBox9.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.ReadOnly = True
-        Me.TextBox9.Size = New System.Drawing.Size(200, 22)
-        Me.TextBox9.TabIndex = 11
-        Me.TextBox9.Text = "1/8"""
-        '
-        'TextBox8
-        '
-        Me.TextBox8.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.TextBox8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox8.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox8.ForeColor = System.Drawing.Color.Gainsboro
-        Me.TextBox8.Location = New System.Drawing.Point(456, 142)
-        Me.TextBox8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox8.Multiline = True
-        Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.ReadOnly = True
-        Me.TextBox8.Size = New System.Drawing.Size(207, 73)
-        Me.TextBox8.TabIndex = 10
-        Me.TextBox8.Text = "   Feed Rate" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  Inch/Min. Range" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Low                  High"
-        Me.TextBox8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox7
-        '
-        Me.TextBox7.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.TextBox7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox7.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox7.ForeColor = System.Drawing.Color.Gainsboro
-        Me.TextBox7.Location = New System.Drawing.Point(250, 142)
-        Me.TextBox7.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox7.Multiline = True
-        Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.ReadOnly = True
-        Me.TextBox7.Size = New System.Drawing.Size(207, 73)
-        Me.TextBox7.TabIndex = 9
-        Me.TextBox7.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  Chip Load Range" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Low                  High"
-        Me.TextBox7.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox6
-        '
-        Me.TextBox6.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.TextBox6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox6.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox6.ForeColor = System.Drawing.Color.Gainsboro
-        Me.TextBox6.Location = New System.Drawing.Point(52, 142)
-        Me.TextBox6.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox6.Multiline = True
-        Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.ReadOnly = True
-        Me.TextBox6.Size = New System.Drawing.Size(200, 73)
-        Me.TextBox6.TabIndex = 8
-        Me.TextBox6.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Tool Diameter"
-        '
-        'TextBox5
-        '
-        Me.TextBox5.BackColor = System.Drawing.Color.LawnGreen
-        Me.TextBox5.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBox5.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox5.Location = New System.Drawing.Point(52, 111)
-        Me.TextBox5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.ReadOnly = True
-        Me.TextBox5.Size = New System.Drawing.Size(63, 19)
-        Me.TextBox5.TabIndex = 7
-        Me.TextBox5.Text = "RPM = "
-        Me.TextBox5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox4
-        '
-        Me.TextBox4.BackColor = System.Drawing.Color.LawnGreen
-        Me.TextBox4.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBox4.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox4.Location = New System.Drawing.Point(110, 111)
-        Me.TextBox4.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.ReadOnly = True
-        Me.TextBox4.Size = New System.Drawing.Size(52, 19)
-        Me.TextBox4.TabIndex = 6
-        Me.TextBox4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox3
-        '
-        Me.TextBox3.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox3.Location = New System.Drawing.Point(299, 73)
-        Me.TextBox3.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.ReadOnly = True
-        Me.TextBox3.Size = New System.Drawing.Size(118, 26)
-        Me.TextBox3.TabIndex = 1
-        Me.TextBox3.Text = "Single Flute"
-        Me.TextBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox2
-        '
-        Me.TextBox2.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox2.Location = New System.Drawing.Point(278, 30)
-        Me.TextBox2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.ReadOnly = True
-        Me.TextBox2.Size = New System.Drawing.Size(160, 29)
-        Me.TextBox2.TabIndex = 0
-        Me.TextBox2.Text = "HARDWOOD"
-        Me.TextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'GroupBox2
-        '
-        Me.GroupBox2.Controls.Add(Me.TextBox71)
-        Me.GroupBox2.Controls.Add(Me.TextBox72)
-        Me.GroupBox2.Controls.Add(Me.TextBox73)
-        Me.GroupBox2.Controls.Add(Me.TextBox68)
-        Me.GroupBox2.Controls.Add(Me.TextBox69)
-        Me.GroupBox2.Controls.Add(Me.TextBox70)
-        Me.GroupBox2.Controls.Add(Me.TextBox44)
-        Me.GroupBox2.Controls.Add(Me.TextBox66)
-        Me.GroupBox2.Controls.Add(Me.TextBox67)
-        Me.GroupBox2.Controls.Add(Me.TextBox41)
-        Me.GroupBox2.Controls.Add(Me.TextBox42)
-        Me.GroupBox2.Controls.Add(Me.TextBox55)
-        Me.GroupBox2.Controls.Add(Me.TextBox43)
-        Me.GroupBox2.Controls.Add(Me.TextBox54)
-        Me.GroupBox2.Controls.Add(Me.TextBox29)
-        Me.GroupBox2.Controls.Add(Me.TextBox50)
-        Me.GroupBox2.Controls.Add(Me.TextBox30)
-        Me.GroupBox2.Controls.Add(Me.TextBox53)
-        Me.GroupBox2.Controls.Add(Me.TextBox31)
-        Me.GroupBox2.Controls.Add(Me.TextBox52)
-        Me.GroupBox2.Controls.Add(Me.TextBox32)
-        Me.GroupBox2.Controls.Add(Me.TextBox51)
-        Me.GroupBox2.Controls.Add(Me.TextBox33)
-        Me.GroupBox2.Controls.Add(Me.TextBox49)
-        Me.GroupBox2.Controls.Add(Me.TextBox34)
-        Me.GroupBox2.Controls.Add(Me.TextBox48)
-        Me.GroupBox2.Controls.Add(Me.TextBox35)
-        Me.GroupBox2.Controls.Add(Me.TextBox47)
-        Me.GroupBox2.Controls.Add(Me.TextBox36)
-        Me.GroupBox2.Controls.Add(Me.TextBox46)
-        Me.GroupBox2.Controls.Add(Me.TextBox37)
-        Me.GroupBox2.Controls.Add(Me.TextBox45)
-        Me.GroupBox2.Controls.Add(Me.TextBox38)
-        Me.GroupBox2.Controls.Add(Me.TextBox39)
-        Me.GroupBox2.Controls.Add(Me.TextBox40)
-        Me.GroupBox2.Location = New System.Drawing.Point(54, 696)
-        Me.GroupBox2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Padding = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.GroupBox2.Size = New System.Drawing.Size(716, 314)
-        Me.GroupBox2.TabIndex = 6
-        Me.GroupBox2.TabStop = False
-        '
-        'TextBox71
-        '
-        Me.TextBox71.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox71.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox71.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox71.Location = New System.Drawing.Point(328, 278)
-        Me.TextBox71.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox71.Name = "TextBox71"
-        Me.TextBox71.ReadOnly = True
-        Me.TextBox71.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox71.TabIndex = 66
-        Me.TextBox71.Text = "-"
-        Me.TextBox71.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox72
-        '
-        Me.TextBox72.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox72.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox72.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox72.Location = New System.Drawing.Point(378, 278)
-        Me.TextBox72.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox72.Name = "TextBox72"
-        Me.TextBox72.ReadOnly = True
-        Me.TextBox72.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox72.TabIndex = 65
-        Me.TextBox72.Text = "0.021"
-        Me.TextBox72.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox73
-        '
-        Me.TextBox73.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox73.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox73.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox73.Location = New System.Drawing.Point(250, 278)
-        Me.TextBox73.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox73.Name = "TextBox73"
-        Me.TextBox73.ReadOnly = True
-        Me.TextBox73.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox73.TabIndex = 64
-        Me.TextBox73.Text = "0.019"
-        Me.TextBox73.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox68
-        '
-        Me.TextBox68.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox68.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox68.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox68.Location = New System.Drawing.Point(328, 256)
-        Me.TextBox68.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox68.Name = "TextBox68"
-        Me.TextBox68.ReadOnly = True
-        Me.TextBox68.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox68.TabIndex = 63
-        Me.TextBox68.Text = "-"
-        Me.TextBox68.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox69
-        '
-        Me.TextBox69.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox69.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox69.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox69.Location = New System.Drawing.Point(378, 256)
-        Me.TextBox69.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox69.Name = "TextBox69"
-        Me.TextBox69.ReadOnly = True
-        Me.TextBox69.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox69.TabIndex = 62
-        Me.TextBox69.Text = "0.018"
-        Me.TextBox69.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox70
-        '
-        Me.TextBox70.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox70.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox70.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox70.Location = New System.Drawing.Point(250, 256)
-        Me.TextBox70.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox70.Name = "TextBox70"
-        Me.TextBox70.ReadOnly = True
-        Me.TextBox70.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox70.TabIndex = 61
-        Me.TextBox70.Text = "0.015"
-        Me.TextBox70.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox44
-        '
-        Me.TextBox44.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox44.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox44.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox44.Location = New System.Drawing.Point(328, 234)
-        Me.TextBox44.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox44.Name = "TextBox44"
-        Me.TextBox44.ReadOnly = True
-        Me.TextBox44.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox44.TabIndex = 60
-        Me.TextBox44.Text = "-"
-        Me.TextBox44.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox66
-        '
-        Me.TextBox66.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox66.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox66.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox66.Location = New System.Drawing.Point(378, 234)
-        Me.TextBox66.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox66.Name = "TextBox66"
-        Me.TextBox66.ReadOnly = True
-        Me.TextBox66.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox66.TabIndex = 59
-        Me.TextBox66.Text = "0.011"
-        Me.TextBox66.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox67
-        '
-        Me.TextBox67.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox67.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox67.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox67.Location = New System.Drawing.Point(250, 234)
-        Me.TextBox67.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox67.Name = "TextBox67"
-        Me.TextBox67.ReadOnly = True
-        Me.TextBox67.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox67.TabIndex = 58
-        Me.TextBox67.Text = "0.009"
-        Me.TextBox67.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox41
-        '
-        Me.TextBox41.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox41.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox41.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox41.Location = New System.Drawing.Point(328, 212)
-        Me.TextBox41.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox41.Name = "TextBox41"
-        Me.TextBox41.ReadOnly = True
-        Me.TextBox41.Size = New System.Drawing.Size(54, 22)
-        Me.TextBox41.TabIndex = 44
-        Me.TextBox41.Text = "-"
-        Me.TextBox41.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox42
-        '
-        Me.TextBox42.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox42.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox42.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox42.Location = New System.Drawing.Point(378, 212)
-        Me.TextBox42.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.ReadOnly = True
-        Me.TextBox42.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox42.TabIndex = 43
-        Me.TextBox42.Text = "0.005"
-        Me.TextBox42.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox55
-        '
-        Me.TextBox55.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox55.Location = New System.Drawing.Point(276, 23)
-        Me.TextBox55.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox55.Name = "TextBox55"
-        Me.TextBox55.ReadOnly = True
-        Me.TextBox55.Size = New System.Drawing.Size(160, 29)
-        Me.TextBox55.TabIndex = 31
-        Me.TextBox55.Text = "HARDWOOD"
-        Me.TextBox55.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox43
-        '
-        Me.TextBox43.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox43.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox43.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox43.Location = New System.Drawing.Point(250, 212)
-        Me.TextBox43.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox43.Name = "TextBox43"
-        Me.TextBox43.ReadOnly = True
-        Me.TextBox43.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox43.TabIndex = 42
-        Me.TextBox43.Text = "0.003"
-        Me.TextBox43.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox54
-        '
-        Me.TextBox54.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox54.Location = New System.Drawing.Point(299, 66)
-        Me.TextBox54.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox54.Name = "TextBox54"
-        Me.TextBox54.ReadOnly = True
-        Me.TextBox54.Size = New System.Drawing.Size(118, 26)
-        Me.TextBox54.TabIndex = 32
-        Me.TextBox54.Text = "Two Flute"
-        Me.TextBox54.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox29
-        '
-        Me.TextBox29.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox29.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox29.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox29.Location = New System.Drawing.Point(535, 278)
-        Me.TextBox29.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox29.Name = "TextBox29"
-        Me.TextBox29.ReadOnly = True
-        Me.TextBox29.Size = New System.Drawing.Size(52, 22)
-        Me.TextBox29.TabIndex = 57
-        Me.TextBox29.Text = "-"
-        Me.TextBox29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox50
-        '
-        Me.TextBox50.BackColor = System.Drawing.SystemColors.HotTrack
-        Me.TextBox50.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox50.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox50.ForeColor = System.Drawing.Color.Gainsboro
-        Me.TextBox50.Location = New System.Drawing.Point(250, 139)
-        Me.TextBox50.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox50.Multiline = True
-        Me.TextBox50.Name = "TextBox50"
-        Me.TextBox50.ReadOnly = True
-        Me.TextBox50.Size = New System.Drawing.Size(207, 73)
-        Me.TextBox50.TabIndex = 36
-        Me.TextBox50.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  Chip Load Range" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Low                  High"
-        Me.TextBox50.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox30
-        '
-        Me.TextBox30.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox30.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox30.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox30.Location = New System.Drawing.Point(584, 278)
-        Me.TextBox30.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox30.Name = "TextBox30"
-        Me.TextBox30.ReadOnly = True
-        Me.TextBox30.Size = New System.Drawing.Size(79, 22)
-        Me.TextBox30.TabIndex = 56
-        Me.TextBox30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox53
-        '
-        Me.TextBox53.BackColor = System.Drawing.Color.LawnGreen
-        Me.TextBox53.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextBox53.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox53.Location = New System.Drawing.Point(109, 108)
-        Me.TextBox53.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.TextBox53.Name = "TextBox53"
-        Me.TextBox53.ReadOnly = True
-        Me.TextBox53.Size = New System.Drawing.Size(52, 19)
-        Me.TextBox53.TabIndex = 33
-        Me.TextBox53.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'TextBox31
-        '
-        Me.TextBox31.BackColor = System.Drawing.Color.BurlyWood
-        Me.TextBox31.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.TextBox31.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    End Sub
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' IsNumeric rejects an empty box as well as non-numeric text, so a blank RPM never reaches
+        ' the multiplications below. Only the RPM box is checked here. The reference boxes are
+        ' converted later without a check.
+        If IsNumeric(TextBox1.Text) = False Then
+            ' The handler exits before writing any table, so every result box keeps the values
+            ' from the last successful run.
+            TextBox1.Text = ""
+            MessageBox.Show("Enter numeric value e.g. 14000", "Enter RPM value", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+            ' Leaving here keeps the string-to-Double conversions below from throwing on the RPM
+            ' text.
+            Exit Sub
+        End If
+        'Bit size calculation 1 bit
+        TextBox4.Text = TextBox1.Text
+        ' Val reads the reference value with its "." decimal point whatever the regional settings,
+        ' VB converts the RPM text to Double before multiplying, and the product is written back
+        ' as text. Example: a reference value of 0.05 at 14000 RPM gives 700.
+        TextBox17.Text = Val(TextBox13.Text) * TextBox1.Text
+        ' Reference boxes are not numbered in step with the result boxes. Each result is tied to
+        ' its source only by its own line, so keep these pairings when rearranging the table.
+        TextBox18.Text = Val(TextBox58.Text) * TextBox1.Text
+        TextBox22.Text = Val(TextBox16.Text) * TextBox1.Text
+        TextBox21.Text = Val(TextBox15.Text) * TextBox1.Text
+        TextBox25.Text = Val(TextBox62.Text) * TextBox1.Text
+        TextBox24.Text = Val(TextBox61.Text) * TextBox1.Text
+        TextBox28.Text = Val(TextBox65.Text) * TextBox1.Text
+        TextBox27.Text = Val(TextBox64.Text) * TextBox1.Text
+        'Bit size calculation 2 bits
+        TextBox53.Text = TextBox1.Text
+        ' The two-flute rows read back the one-flute results written above instead of multiplying
+        ' the reference box again, so this block must run after the one-flute block. Example: 700
+        ' doubles to 1400.
+        TextBox40.Text = TextBox17.Text * 2
+        ' The doubled value is parsed from the text form of the product, so it carries whatever
+        ' rounding that text form has.
+        TextBox39.Text = TextBox18.Text * 2
+        TextBox37.Text = TextBox22.Text * 2
+        TextBox36.Text = TextBox21.Text * 2
+        TextBox34.Text = TextBox25.Text * 2
+        TextBox33.Text = TextBox24.Text * 2
+        TextBox31.Text = TextBox28.Text * 2
+        TextBox30.Text = TextBox27.Text * 2
+        'Bit size calculation 3 bits
+        TextBox89.Text = TextBox1.Text
+        ' Same dependency as the two-flute block: 700 triples to 2100. Each row reads the same
+        ' one-flute box as its two-flute counterpart, in the same order.
+        TextBox108.Text = TextBox17.Text * 3
+        TextBox106.Text = TextBox18.Text * 3
+        TextBox102.Text = TextBox22.Text * 3
+        TextBox100.Text = TextBox21.Text * 3
+        TextBox96.Text = TextBox25.Text * 3
+        TextBox94.Text = TextBox24.Text * 3
+        TextBox90.Text = TextBox28.Text * 3
+        TextBox88.Text = TextBox27.Text * 3
+        'Interrupt rate calculation 1 bit
+        TextBox118.Text = TextBox1.Text
+        ' Every table below repeats this pattern. Eight reference values are multiplied by RPM,
+        ' then the two- and three-flute rows are derived from those products. A change to the rule
+        ' has to be made in each block separately.
+        TextBox121.Text = Val(TextBox179.Text) * TextBox1.Text
+        TextBox125.Text = Val(TextBox175.Text) * TextBox1.Text
+        TextBox133.Text = Val(TextBox155.Text) * TextBox1.Text
+        TextBox137.Text = Val(TextBox151.Text) * TextBox1.Text
+        TextBox132.Text = Val(TextBox145.Text) * TextBox1.Text
+        TextBox128.Text = Val(TextBox127.Text) * TextBox1.Text
+        TextBox120.Text = Val(TextBox119.Text) * TextBox1.Text
+        TextBox116.Text = Val(TextBox117.Text) * TextBox1.Text
+        'Interrupt rate calculation 2 bits
+        TextBox146.Text = TextBox118.Text
+        ' This reads TextBox121 and the other one-flute results from the block above, not
+        ' TextBox179 and its neighbours, so it depends on that block having run earlier in this
+        ' call.
+        TextBox149.Text = TextBox121.Text * 2
+        TextBox153.Text = TextBox125.Text * 2
+        TextBox161.Text = TextBox133.Text * 2
+        TextBox165.Text = TextBox137.Text * 2
+        TextBox160.Text = TextBox132.Text * 2
+        TextBox156.Text = TextBox128.Text * 2
+        TextBox148.Text = TextBox120.Text * 2
+        TextBox144.Text = TextBox116.Text * 2
+        'Interrupt rate calculation 3 bits
+        TextBox174.Text = TextBox118.Text
+        ' Tripled from the same one-flute results as the two-flute rows above, not from the
+        ' two-flute rows.
+        TextBox177.Text = TextBox121.Text * 3
+        TextBox181.Text = TextBox125.Text * 3
+        TextBox189.Text = TextBox133.Text * 3
+        TextBox193.Text = TextBox137.Text * 3
+        TextBox188.Text = TextBox132.Text * 3
+        TextBox184.Text = TextBox128.Text * 3
+        TextBox176.Text = TextBox120.Text * 3
+        TextBox172.Text = TextBox116.Text * 3
+        'Rate profile calculation bit size 1
+        TextBox202.Text = TextBox1.Text
+        TextBox205.Text = Val(TextBox431.Text) * TextBox1.Text
+        TextBox209.Text = Val(TextBox427.Text) * TextBox1.Text
+        TextBox217.Text = Val(TextBox407.Text) * TextBox1.Text
+        TextBox221.Text = Val(TextBox403.Text) * TextBox1.Text
+        TextBox216.Text = Val(TextBox397.Text) * TextBox1.Text
+        TextBox212.Text = Val(TextBox379.Text) * TextBox1.Text
+        TextBox204.Text = Val(TextBox371.Text) * TextBox1.Text
+        TextBox200.Text = Val(TextBox369.Text) * TextBox1.Text
+        'Rate profile 2 bit size
+        TextBox230.Text = TextBox1.Text
+        TextBox233.Text = TextBox205.Text * 2
+        TextBox237.Text = TextBox209.Text * 2
+        TextBox245.Text = TextBox217.Text * 2
+        TextBox249.Text = TextBox221.Text * 2
+        TextBox244.Text = TextBox216.Text * 2
+        TextBox240.Text = TextBox212.Text * 2
+        TextBox232.Text = TextBox204.Text * 2
+        TextBox228.Text = TextBox200.Text * 2
+        'Rate profile 3 bit size
+        TextBox258.Text = TextBox1.Text
+        TextBox261.Text = TextBox205.Text * 3
+        TextBox265.Text = TextBox209.Text * 3
+        TextBox273.Text = TextBox217.Text * 3
+        TextBox277.Text = TextBox221.Text * 3
+        TextBox272.Text = TextBox216.Text * 3
+        TextBox268.Text = TextBox212.Text * 3
+        TextBox260.Text = TextBox204.Text * 3
+        TextBox256.Text = TextBox200.Text * 3
+        'Rate profile table interrupt frequency
+        TextBox286.Text = TextBox1.Text
+        ' This heading text is reused for the blocks starting at 197 and 287. The source boxes,
+        ' not the heading, identify which table a block fills.
+        TextBox289.Text = Val(TextBox683.Text) * TextBox1.Text
+        TextBox293.Text = Val(TextBox679.Text) * TextBox1.Text
+        TextBox301.Text = Val(TextBox659.Text) * TextBox1.Text
+        TextBox305.Text = Val(TextBox655.Text) * TextBox1.Text
+        TextBox300.Text = Val(TextBox649.Text) * TextBox1.Text
+        TextBox296.Text = Val(TextBox631.Text) * TextBox1.Text
+        TextBox288.Text = Val(TextBox623.Text) * TextBox1.Text
+        TextBox284.Text = Val(TextBox621.Text) * TextBox1.Text
+        'Rate profile table interrupt frequency 2 bits
+        TextBox314.Text = TextBox1.Text
+        TextBox317.Text = TextBox289.Text * 2
+        TextBox321.Text = TextBox293.Text * 2
+        TextBox329.Text = TextBox301.Text * 2
+        TextBox333.Text = TextBox305.Text * 2
+        TextBox328.Text = TextBox300.Text * 2
+        TextBox324.Text = TextBox296.Text * 2
+        TextBox316.Text = TextBox288.Text * 2
+        TextBox312.Text = TextBox284.Text * 2
+        'Rate profile table interrupt frequency 3 bits
+        TextBox342.Text = TextBox1.Text
+        TextBox345.Text = TextBox289.Text * 3
+        TextBox349.Text = TextBox293.Text * 3
+        TextBox357.Text = TextBox301.Text * 3
+        TextBox361.Text = TextBox305.Text * 3
+        TextBox356.Text = TextBox300.Text * 3
+        TextBox352.Text = TextBox296.Text * 3
+        TextBox344.Text = TextBox288.Text * 3
+        TextBox340.Text = TextBox284.Text * 3
+        'Rate profile table requested Hz rate
+        TextBox370.Text = TextBox1.Text
+        ' The same heading appears again at 227 with different source boxes.
+        TextBox373.Text = Val(TextBox878.Text) * TextBox1.Text
+        TextBox377.Text = Val(TextBox877.Text) * TextBox1.Text
+        TextBox385.Text = Val(TextBox875.Text) * TextBox1.Text
+        TextBox389.Text = Val(TextBox874.Text) * TextBox1.Text
+        TextBox384.Text = Val(TextBox872.Text) * TextBox1.Text
+        TextBox380.Text = Val(TextBox871.Text) * TextBox1.Text
+        TextBox372.Text = Val(TextBox869.Text) * TextBox1.Text
+        TextBox368.Text = Val(TextBox868.Text) * TextBox1.Text
+        'Rate profile table requested Hz rate 2 bits
+        TextBox398.Text = TextBox1.Text
+        TextBox401.Text = TextBox373.Text * 2
+        TextBox405.Text = TextBox377.Text * 2
+        TextBox413.Text = TextBox385.Text * 2
+        TextBox417.Text = TextBox389.Text * 2
+        TextBox412.Text = TextBox384.Text * 2
+        TextBox408.Text = TextBox380.Text * 2
+        TextBox400.Text = TextBox372.Text * 2
+        TextBox396.Text = TextBox368.Text * 2
+        'Rate profile table requested Hz rate 3 bits
+        TextBox426.Text = TextBox1.Text
+        TextBox429.Text = TextBox373.Text * 3
+        TextBox433.Text = TextBox377.Text * 3
+        TextBox441.Text = TextBox385.Text * 3
+        TextBox445.Text = TextBox389.Text * 3
+        TextBox440.Text = TextBox384.Text * 3
+        TextBox436.Text = TextBox380.Text * 3
+        TextBox428.Text = TextBox372.Text * 3
+        TextBox424.Text = TextBox368.Text * 3
+        'Rate table actual delta rate profile
+        TextBox454.Text = TextBox1.Text
+        ' The same heading appears again at 257. Its source boxes run 914, 913, 911, 910, 908,
+        ' 907, 905, 904, skipping every third number, and that pattern is kept in each of these
+        ' later tables.
+        TextBox457.Text = Val(TextBox914.Text) * TextBox1.Text
+        TextBox461.Text = Val(TextBox913.Text) * TextBox1.Text
+        TextBox469.Text = Val(TextBox911.Text) * TextBox1.Text
+        TextBox473.Text = Val(TextBox910.Text) * TextBox1.Text
+        TextBox468.Text = Val(TextBox908.Text) * TextBox1.Text
+        TextBox464.Text = Val(TextBox907.Text) * TextBox1.Text
+        TextBox456.Text = Val(TextBox905.Text) * TextBox1.Text
+        TextBox452.Text = Val(TextBox904.Text) * TextBox1.Text
+        'Rate table actual delta rate profile 2 bits
+        TextBox482.Text = TextBox1.Text
+        TextBox485.Text = TextBox457.Text * 2
+        TextBox489.Text = TextBox461.Text * 2
+        TextBox497.Text = TextBox469.Text * 2
+        TextBox501.Text = TextBox473.Text * 2
+        TextBox496.Text = TextBox468.Text * 2
+        TextBox492.Text = TextBox464.Text * 2
+        TextBox484.Text = TextBox456.Text * 2
+        TextBox480.Text = TextBox452.Text * 2
+        'Rate table actual delta rate profile 3 bits
+        TextBox510.Text = TextBox1.Text
+        TextBox513.Text = TextBox457.Text * 3
+        TextBox517.Text = TextBox461.Text * 3
+        TextBox525.Text = TextBox469.Text * 3
+        TextBox529.Text = TextBox473.Text * 3
+        TextBox524.Text = TextBox468.Text * 3
+        TextBox520.Text = TextBox464.Text * 3
+        TextBox512.Text = TextBox456.Text * 3
+        TextBox508.Text = TextBox452.Text * 3
+        'Rate profile table interrupt frequency
+        TextBox538.Text = TextBox1.Text
+        ' Sources here run from TextBox950 downward. The output boxes are distinct from the
+        ' earlier tables, so blocks can be reordered only together with their two- and three-flute
+        ' followers.
+        TextBox541.Text = Val(TextBox950.Text) * TextBox1.Text
+        TextBox545.Text = Val(TextBox949.Text) * TextBox1.Text
+        TextBox553.Text = Val(TextBox947.Text) * TextBox1.Text
+        TextBox557.Text = Val(TextBox946.Text) * TextBox1.Text
+        TextBox552.Text = Val(TextBox944.Text) * TextBox1.Text
+        TextBox548.Text = Val(TextBox943.Text) * TextBox1.Text
+        TextBox540.Text = Val(TextBox941.Text) * TextBox1.Text
+        TextBox536.Text = Val(TextBox940.Text) * TextBox1.Text
+        'Rate profile table interrupt frequency 2 bits
+        TextBox566.Text = TextBox1.Text
+        TextBox569.Text = TextBox541.Text * 2
+        TextBox573.Text = TextBox545.Text * 2
+        TextBox581.Text = TextBox553.Text * 2
+        TextBox585.Text = TextBox557.Text * 2
+        TextBox580.Text = TextBox552.Text * 2
+        TextBox576.Text = TextBox548.Text * 2
+        TextBox568.Text = TextBox540.Text * 2
+        TextBox564.Text = TextBox536.Text * 2
+        'Rate profile table interrupt frequency 3 bits
+        TextBox594.Text = TextBox1.Text
+        TextBox597.Text = TextBox541.Text * 3
+        TextBox601.Text = TextBox545.Text * 3
+        TextBox609.Text = TextBox553.Text * 3
+        TextBox613.Text = TextBox557.Text * 3
+        TextBox608.Text = TextBox552.Text * 3
+        TextBox604.Text = TextBox548.Text * 3
+        TextBox596.Text = TextBox540.Text * 3
+        TextBox592.Text = TextBox536.Text * 3
+        'Rate profile table requested Hz rate
+        TextBox622.Text = TextBox1.Text
+        TextBox625.Text = Val(TextBox986.Text) * TextBox1.Text
+        TextBox629.Text = Val(TextBox985.Text) * TextBox1.Text
+        TextBox637.Text = Val(TextBox983.Text) * TextBox1.Text
+        TextBox641.Text = Val(TextBox982.Text) * TextBox1.Text
+        TextBox636.Text = Val(TextBox980.Text) * TextBox1.Text
+        TextBox632.Text = Val(TextBox979.Text) * TextBox1.Text
+        TextBox624.Text = Val(TextBox977.Text) * TextBox1.Text
+        TextBox620.Text = Val(TextBox976.Text) * TextBox1.Text
+        'Rate profile table requested Hz rate 2 bits
+        TextBox650.Text = TextBox1.Text
+        TextBox653.Text = TextBox625.Text * 2
+        TextBox657.Text = TextBox629.Text * 2
+        TextBox665.Text = TextBox637.Text * 2
+        TextBox669.Text = TextBox641.Text * 2
+        TextBox664.Text = TextBox636.Text * 2
+        TextBox660.Text = TextBox632.Text * 2
+        TextBox652.Text = TextBox624.Text * 2
+        TextBox648.Text = TextBox620.Text * 2
+        'Rate profile table requested Hz rate 3 bits
+        TextBox678.Text = TextBox1.Text
+        TextBox681.Text = TextBox625.Text * 3
+        TextBox685.Text = TextBox629.Text * 3
+        TextBox693.Text = TextBox637.Text * 3
+        TextBox697.Text = TextBox641.Text * 3
+        TextBox692.Text = TextBox636.Text * 3
+        TextBox688.Text = TextBox632.Text * 3
+        TextBox680.Text = TextBox624.Text * 3
+        TextBox676.Text = TextBox620.Text * 3
+        'Rate table actual delta rate profile
+        TextBox706.Text = TextBox1.Text
+        TextBox709.Text = Val(TextBox1022.Text) * TextBox1.Text
+        TextBox713.Text = Val(TextBox1021.Text) * TextBox1.Text
+        TextBox721.Text = Val(TextBox1019.Text) * TextBox1.Text
+        TextBox725.Text = Val(TextBox1018.Text) * TextBox1.Text
+        TextBox720.Text = Val(TextBox1016.Text) * TextBox1.Text
+        TextBox716.Text = Val(TextBox1015.Text) * TextBox1.Text
+        TextBox708.Text = Val(TextBox1013.Text) * TextBox1.Text
+        TextBox704.Text = Val(TextBox1012.Text) * TextBox1.Text
+        'Rate table actual delta rate profile 2 bits
+        TextBox734.Text = TextBox1.Text
+        TextBox737.Text = TextBox709.Text * 2
+        TextBox741.Text = TextBox713.Text * 2
+        TextBox749.Text = TextBox721.Text * 2
+        TextBox753.Text = TextBox725.Text * 2
+        TextBox748.Text = TextBox720.Text * 2
+        TextBox744.Text = TextBox716.Text * 2
+        TextBox736.Text = TextBox708.Text * 2
+        TextBox732.Text = TextBox704.Text * 2
+        'Rate table actual delta rate profile 3 bits
+        TextBox762.Text = TextBox1.Text
+        TextBox765.Text = TextBox709.Text * 3
+        TextBox769.Text = TextBox713.Text * 3
+        TextBox777.Text = TextBox721.Text * 3
+        TextBox781.Text = TextBox725.Text * 3
+        TextBox776.Text = TextBox720.Text * 3
+        TextBox772.Text = TextBox716.Text * 3
+        TextBox764.Text = TextBox708.Text * 3
+        TextBox760.Text = TextBox704.Text * 3
+        'Rate profile table interrupt frequency
+        TextBox790.Text = TextBox1.Text
+        ' This is the last table. Its two- and three-flute rows below depend on these eight
+        ' products in the same way as the earlier blocks.
+        TextBox793.Text = Val(TextBox1058.Text) * TextBox1.Text
+        TextBox797.Text = Val(TextBox1057.Text) * TextBox1.Text
+        TextBox805.Text = Val(TextBox1055.Text) * TextBox1.Text
+        TextBox809.Text = Val(TextBox1054.Text) * TextBox1.Text
+        TextBox804.Text = Val(TextBox1052.Text) * TextBox1.Text
+        TextBox800.Text = Val(TextBox1051.Text) * TextBox1.Text
+        TextBox792.Text = Val(TextBox1049.Text) * TextBox1.Text
+        TextBox788.Text = Val(TextBox1048.Text) * TextBox1.Text
+        'Rate profile table interrupt frequency 2 bits
+        TextBox818.Text = TextBox1.Text
+        TextBox821.Text = TextBox793.Text * 2
+        TextBox825.Text = TextBox797.Text * 2
+        TextBox833.Text = TextBox805.Text * 2
+        TextBox837.Text = TextBox809.Text * 2
+        TextBox832.Text = TextBox804.Text * 2
+        TextBox828.Text = TextBox800.Text * 2
+        TextBox820.Text = TextBox792.Text * 2
+        TextBox816.Text = TextBox788.Text * 2
+        'Rate profile table interrupt frequency 3 bits
+        TextBox846.Text = TextBox1.Text
+        TextBox849.Text = TextBox793.Text * 3
+        TextBox853.Text = TextBox797.Text * 3
+        TextBox861.Text = TextBox805.Text * 3
+        TextBox865.Text = TextBox809.Text * 3
+        TextBox860.Text = TextBox804.Text * 3
+        TextBox856.Text = TextBox800.Text * 3
+        TextBox848.Text = TextBox792.Text * 3
+        TextBox844.Text = TextBox788.Text * 3
 
+    End Sub
 End Class

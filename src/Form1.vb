@@ -14,7 +14,7 @@ Partial Friend Class Form1
             ' text.
             Exit Sub
         End If
-        'Bit size calculation 1 bit
+        'HARDWOOD Single Flute
         TextBox4.Text = TextBox1.Text
         ' Val reads the reference value with its "." decimal point whatever the regional settings,
         ' VB converts the RPM text to Double before multiplying, and the product is written back
@@ -29,7 +29,7 @@ Partial Friend Class Form1
         TextBox24.Text = Val(TextBox61.Text) * TextBox1.Text
         TextBox28.Text = Val(TextBox65.Text) * TextBox1.Text
         TextBox27.Text = Val(TextBox64.Text) * TextBox1.Text
-        'Bit size calculation 2 bits
+        'HARDWOOD Two Flute
         TextBox53.Text = TextBox1.Text
         ' The two-flute rows read back the one-flute results written above instead of multiplying
         ' the reference box again, so this block must run after the one-flute block. Example: 700
@@ -44,7 +44,7 @@ Partial Friend Class Form1
         TextBox33.Text = TextBox24.Text * 2
         TextBox31.Text = TextBox28.Text * 2
         TextBox30.Text = TextBox27.Text * 2
-        'Bit size calculation 3 bits
+        'HARDWOOD Three Flute
         TextBox89.Text = TextBox1.Text
         ' Same dependency as the two-flute block: 700 triples to 2100. Each row reads the same
         ' one-flute box as its two-flute counterpart, in the same order.
@@ -56,7 +56,7 @@ Partial Friend Class Form1
         TextBox94.Text = TextBox24.Text * 3
         TextBox90.Text = TextBox28.Text * 3
         TextBox88.Text = TextBox27.Text * 3
-        'Interrupt rate calculation 1 bit
+        'SOFTWOOD / PLWOOD Single Flute
         TextBox118.Text = TextBox1.Text
         ' Every table below repeats this pattern. Eight reference values are multiplied by RPM,
         ' then the two- and three-flute rows are derived from those products. A change to the rule
@@ -69,7 +69,7 @@ Partial Friend Class Form1
         TextBox128.Text = Val(TextBox127.Text) * TextBox1.Text
         TextBox120.Text = Val(TextBox119.Text) * TextBox1.Text
         TextBox116.Text = Val(TextBox117.Text) * TextBox1.Text
-        'Interrupt rate calculation 2 bits
+        'SOFTWOOD / PLWOOD Two Flute
         TextBox146.Text = TextBox118.Text
         ' This reads TextBox121 and the other one-flute results from the block above, not
         ' TextBox179 and its neighbours, so it depends on that block having run earlier in this
@@ -82,7 +82,7 @@ Partial Friend Class Form1
         TextBox156.Text = TextBox128.Text * 2
         TextBox148.Text = TextBox120.Text * 2
         TextBox144.Text = TextBox116.Text * 2
-        'Interrupt rate calculation 3 bits
+        'SOFTWOOD / PLWOOD Three Flute
         TextBox174.Text = TextBox118.Text
         ' Tripled from the same one-flute results as the two-flute rows above, not from the
         ' two-flute rows.
@@ -94,7 +94,7 @@ Partial Friend Class Form1
         TextBox184.Text = TextBox128.Text * 3
         TextBox176.Text = TextBox120.Text * 3
         TextBox172.Text = TextBox116.Text * 3
-        'Rate profile calculation bit size 1
+        'MDF / PARTICLE BOARD Single Flute
         TextBox202.Text = TextBox1.Text
         TextBox205.Text = Val(TextBox431.Text) * TextBox1.Text
         TextBox209.Text = Val(TextBox427.Text) * TextBox1.Text
@@ -104,7 +104,7 @@ Partial Friend Class Form1
         TextBox212.Text = Val(TextBox379.Text) * TextBox1.Text
         TextBox204.Text = Val(TextBox371.Text) * TextBox1.Text
         TextBox200.Text = Val(TextBox369.Text) * TextBox1.Text
-        'Rate profile 2 bit size
+        'MDF / PARTICLE BOARD Two Flute
         TextBox230.Text = TextBox1.Text
         TextBox233.Text = TextBox205.Text * 2
         TextBox237.Text = TextBox209.Text * 2
@@ -114,7 +114,7 @@ Partial Friend Class Form1
         TextBox240.Text = TextBox212.Text * 2
         TextBox232.Text = TextBox204.Text * 2
         TextBox228.Text = TextBox200.Text * 2
-        'Rate profile 3 bit size
+        'MDF / PARTICLE BOARD Three Flute
         TextBox258.Text = TextBox1.Text
         TextBox261.Text = TextBox205.Text * 3
         TextBox265.Text = TextBox209.Text * 3
@@ -124,10 +124,8 @@ Partial Friend Class Form1
         TextBox268.Text = TextBox212.Text * 3
         TextBox260.Text = TextBox204.Text * 3
         TextBox256.Text = TextBox200.Text * 3
-        'Rate profile table interrupt frequency
+        'HARD PLASTIC Single Flute
         TextBox286.Text = TextBox1.Text
-        ' This heading text is reused for the blocks starting at 197 and 287. The source boxes,
-        ' not the heading, identify which table a block fills.
         TextBox289.Text = Val(TextBox683.Text) * TextBox1.Text
         TextBox293.Text = Val(TextBox679.Text) * TextBox1.Text
         TextBox301.Text = Val(TextBox659.Text) * TextBox1.Text
@@ -136,7 +134,7 @@ Partial Friend Class Form1
         TextBox296.Text = Val(TextBox631.Text) * TextBox1.Text
         TextBox288.Text = Val(TextBox623.Text) * TextBox1.Text
         TextBox284.Text = Val(TextBox621.Text) * TextBox1.Text
-        'Rate profile table interrupt frequency 2 bits
+        'HARD PLASTIC Two Flute
         TextBox314.Text = TextBox1.Text
         TextBox317.Text = TextBox289.Text * 2
         TextBox321.Text = TextBox293.Text * 2
@@ -146,7 +144,7 @@ Partial Friend Class Form1
         TextBox324.Text = TextBox296.Text * 2
         TextBox316.Text = TextBox288.Text * 2
         TextBox312.Text = TextBox284.Text * 2
-        'Rate profile table interrupt frequency 3 bits
+        'HARD PLASTIC Three Flute
         TextBox342.Text = TextBox1.Text
         TextBox345.Text = TextBox289.Text * 3
         TextBox349.Text = TextBox293.Text * 3
@@ -156,9 +154,8 @@ Partial Friend Class Form1
         TextBox352.Text = TextBox296.Text * 3
         TextBox344.Text = TextBox288.Text * 3
         TextBox340.Text = TextBox284.Text * 3
-        'Rate profile table requested Hz rate
+        'SOFT PLASTIC Single Flute
         TextBox370.Text = TextBox1.Text
-        ' The same heading appears again at 227 with different source boxes.
         TextBox373.Text = Val(TextBox878.Text) * TextBox1.Text
         TextBox377.Text = Val(TextBox877.Text) * TextBox1.Text
         TextBox385.Text = Val(TextBox875.Text) * TextBox1.Text
@@ -167,7 +164,7 @@ Partial Friend Class Form1
         TextBox380.Text = Val(TextBox871.Text) * TextBox1.Text
         TextBox372.Text = Val(TextBox869.Text) * TextBox1.Text
         TextBox368.Text = Val(TextBox868.Text) * TextBox1.Text
-        'Rate profile table requested Hz rate 2 bits
+        'SOFT PLASTIC Two Flute
         TextBox398.Text = TextBox1.Text
         TextBox401.Text = TextBox373.Text * 2
         TextBox405.Text = TextBox377.Text * 2
@@ -177,7 +174,7 @@ Partial Friend Class Form1
         TextBox408.Text = TextBox380.Text * 2
         TextBox400.Text = TextBox372.Text * 2
         TextBox396.Text = TextBox368.Text * 2
-        'Rate profile table requested Hz rate 3 bits
+        'SOFT PLASTIC Three Flute
         TextBox426.Text = TextBox1.Text
         TextBox429.Text = TextBox373.Text * 3
         TextBox433.Text = TextBox377.Text * 3
@@ -187,11 +184,10 @@ Partial Friend Class Form1
         TextBox436.Text = TextBox380.Text * 3
         TextBox428.Text = TextBox372.Text * 3
         TextBox424.Text = TextBox368.Text * 3
-        'Rate table actual delta rate profile
+        'SOLID SURFACE Single Flute
         TextBox454.Text = TextBox1.Text
-        ' The same heading appears again at 257. Its source boxes run 914, 913, 911, 910, 908,
-        ' 907, 905, 904, skipping every third number, and that pattern is kept in each of these
-        ' later tables.
+        ' Its source boxes run 914, 913, 911, 910, 908, 907, 905, 904, skipping every third number,
+        ' and that pattern is kept in each of these later tables.
         TextBox457.Text = Val(TextBox914.Text) * TextBox1.Text
         TextBox461.Text = Val(TextBox913.Text) * TextBox1.Text
         TextBox469.Text = Val(TextBox911.Text) * TextBox1.Text
@@ -200,7 +196,7 @@ Partial Friend Class Form1
         TextBox464.Text = Val(TextBox907.Text) * TextBox1.Text
         TextBox456.Text = Val(TextBox905.Text) * TextBox1.Text
         TextBox452.Text = Val(TextBox904.Text) * TextBox1.Text
-        'Rate table actual delta rate profile 2 bits
+        'SOLID SURFACE Two Flute
         TextBox482.Text = TextBox1.Text
         TextBox485.Text = TextBox457.Text * 2
         TextBox489.Text = TextBox461.Text * 2
@@ -210,7 +206,7 @@ Partial Friend Class Form1
         TextBox492.Text = TextBox464.Text * 2
         TextBox484.Text = TextBox456.Text * 2
         TextBox480.Text = TextBox452.Text * 2
-        'Rate table actual delta rate profile 3 bits
+        'SOLID SURFACE Three Flute
         TextBox510.Text = TextBox1.Text
         TextBox513.Text = TextBox457.Text * 3
         TextBox517.Text = TextBox461.Text * 3
@@ -220,7 +216,7 @@ Partial Friend Class Form1
         TextBox520.Text = TextBox464.Text * 3
         TextBox512.Text = TextBox456.Text * 3
         TextBox508.Text = TextBox452.Text * 3
-        'Rate profile table interrupt frequency
+        'ACRYLIC Single Flute
         TextBox538.Text = TextBox1.Text
         ' Sources here run from TextBox950 downward. The output boxes are distinct from the
         ' earlier tables, so blocks can be reordered only together with their two- and three-flute
@@ -233,7 +229,7 @@ Partial Friend Class Form1
         TextBox548.Text = Val(TextBox943.Text) * TextBox1.Text
         TextBox540.Text = Val(TextBox941.Text) * TextBox1.Text
         TextBox536.Text = Val(TextBox940.Text) * TextBox1.Text
-        'Rate profile table interrupt frequency 2 bits
+        'ACRYLIC Two Flute
         TextBox566.Text = TextBox1.Text
         TextBox569.Text = TextBox541.Text * 2
         TextBox573.Text = TextBox545.Text * 2
@@ -243,7 +239,7 @@ Partial Friend Class Form1
         TextBox576.Text = TextBox548.Text * 2
         TextBox568.Text = TextBox540.Text * 2
         TextBox564.Text = TextBox536.Text * 2
-        'Rate profile table interrupt frequency 3 bits
+        'ACRYLIC Three Flute
         TextBox594.Text = TextBox1.Text
         TextBox597.Text = TextBox541.Text * 3
         TextBox601.Text = TextBox545.Text * 3
@@ -253,7 +249,7 @@ Partial Friend Class Form1
         TextBox604.Text = TextBox548.Text * 3
         TextBox596.Text = TextBox540.Text * 3
         TextBox592.Text = TextBox536.Text * 3
-        'Rate profile table requested Hz rate
+        'ALUMINUM Single Flute
         TextBox622.Text = TextBox1.Text
         TextBox625.Text = Val(TextBox986.Text) * TextBox1.Text
         TextBox629.Text = Val(TextBox985.Text) * TextBox1.Text
@@ -263,7 +259,7 @@ Partial Friend Class Form1
         TextBox632.Text = Val(TextBox979.Text) * TextBox1.Text
         TextBox624.Text = Val(TextBox977.Text) * TextBox1.Text
         TextBox620.Text = Val(TextBox976.Text) * TextBox1.Text
-        'Rate profile table requested Hz rate 2 bits
+        'ALUMINUM Two Flute
         TextBox650.Text = TextBox1.Text
         TextBox653.Text = TextBox625.Text * 2
         TextBox657.Text = TextBox629.Text * 2
@@ -273,7 +269,7 @@ Partial Friend Class Form1
         TextBox660.Text = TextBox632.Text * 2
         TextBox652.Text = TextBox624.Text * 2
         TextBox648.Text = TextBox620.Text * 2
-        'Rate profile table requested Hz rate 3 bits
+        'ALUMINUM Three Flute
         TextBox678.Text = TextBox1.Text
         TextBox681.Text = TextBox625.Text * 3
         TextBox685.Text = TextBox629.Text * 3
@@ -283,7 +279,7 @@ Partial Friend Class Form1
         TextBox688.Text = TextBox632.Text * 3
         TextBox680.Text = TextBox624.Text * 3
         TextBox676.Text = TextBox620.Text * 3
-        'Rate table actual delta rate profile
+        'HIGH PRESSURE LAMINATE Single Flute
         TextBox706.Text = TextBox1.Text
         TextBox709.Text = Val(TextBox1022.Text) * TextBox1.Text
         TextBox713.Text = Val(TextBox1021.Text) * TextBox1.Text
@@ -293,7 +289,7 @@ Partial Friend Class Form1
         TextBox716.Text = Val(TextBox1015.Text) * TextBox1.Text
         TextBox708.Text = Val(TextBox1013.Text) * TextBox1.Text
         TextBox704.Text = Val(TextBox1012.Text) * TextBox1.Text
-        'Rate table actual delta rate profile 2 bits
+        'HIGH PRESSURE LAMINATE Two Flute
         TextBox734.Text = TextBox1.Text
         TextBox737.Text = TextBox709.Text * 2
         TextBox741.Text = TextBox713.Text * 2
@@ -303,7 +299,7 @@ Partial Friend Class Form1
         TextBox744.Text = TextBox716.Text * 2
         TextBox736.Text = TextBox708.Text * 2
         TextBox732.Text = TextBox704.Text * 2
-        'Rate table actual delta rate profile 3 bits
+        'HIGH PRESSURE LAMINATE Three Flute
         TextBox762.Text = TextBox1.Text
         TextBox765.Text = TextBox709.Text * 3
         TextBox769.Text = TextBox713.Text * 3
@@ -313,7 +309,7 @@ Partial Friend Class Form1
         TextBox772.Text = TextBox716.Text * 3
         TextBox764.Text = TextBox708.Text * 3
         TextBox760.Text = TextBox704.Text * 3
-        'Rate profile table interrupt frequency
+        'PHENOLIC Single Flute
         TextBox790.Text = TextBox1.Text
         ' This is the last table. Its two- and three-flute rows below depend on these eight
         ' products in the same way as the earlier blocks.
@@ -325,7 +321,7 @@ Partial Friend Class Form1
         TextBox800.Text = Val(TextBox1051.Text) * TextBox1.Text
         TextBox792.Text = Val(TextBox1049.Text) * TextBox1.Text
         TextBox788.Text = Val(TextBox1048.Text) * TextBox1.Text
-        'Rate profile table interrupt frequency 2 bits
+        'PHENOLIC Two Flute
         TextBox818.Text = TextBox1.Text
         TextBox821.Text = TextBox793.Text * 2
         TextBox825.Text = TextBox797.Text * 2
@@ -335,7 +331,7 @@ Partial Friend Class Form1
         TextBox828.Text = TextBox800.Text * 2
         TextBox820.Text = TextBox792.Text * 2
         TextBox816.Text = TextBox788.Text * 2
-        'Rate profile table interrupt frequency 3 bits
+        'PHENOLIC Three Flute
         TextBox846.Text = TextBox1.Text
         TextBox849.Text = TextBox793.Text * 3
         TextBox853.Text = TextBox797.Text * 3

@@ -1,8 +1,3 @@
-Imports System.Drawing.Drawing2D
-Imports Microsoft.Win32
-Imports Microsoft.VisualBasic.FileIO
-Imports System.Math
-
 Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
 
